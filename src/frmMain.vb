@@ -1,0 +1,38 @@
+Public Class frmMain
+    Private drawing As PaintbearDrawing
+    Private lastPoint As Point
+
+    ' Open... adds an item for the chosen file where MenuItem15 stands and clicks it, so that
+    ' PaintbearMenuItem opens the image.
+    Private Sub MenuItem2_Click(sender As Object, e As EventArgs) Handles MenuItem2.Click
+        Using dialog As New OpenFileDialog()
+            dialog.Filter = "Images|*.bmp;*.png;*.jpg;*.jpeg;*.gif"
+            If dialog.ShowDialog() = DialogResult.OK Then
+                Dim item As New PaintbearMenuItem()
+                item.Text = dialog.FileName
+                MenuItem1.MenuItems.Add(item)
+                item.PerformClick()
+            End If
+        End Using
+    End Sub
+
+    Private Sub MenuItem3_Click(sender As Object, e As EventArgs) Handles MenuItem3.Click
+        paintbear_status.Show()
+    End Sub
+
+    Private Sub drawBox_BackgroundImageChanged(sender As Object, e As EventArgs) Handles drawBox.BackgroundImageChanged
+        drawing = New PaintbearDrawing(drawBox.BackgroundImage)
+    End Sub
+
+    Private Sub drawBox_MouseDown(sender As Object, e As MouseEventArgs) Handles drawBox.MouseDown
+        lastPoint = e.Location
+    End Sub
+
+    Private Sub drawBox_MouseMove(sender As Object, e As MouseEventArgs) Handles drawBox.MouseMove
+        If e.Button = MouseButtons.Left AndAlso drawing IsNot Nothing Then
+            drawing.Graphics.DrawLine(Pens.Black, lastPoint, e.Location)
+            lastPoint = e.Location
+            drawBox.Refresh()
+        End If
+    End Sub
+End Class
