@@ -20,8 +20,14 @@ Public Class frmMain
         paintbear_status.Show()
     End Sub
 
+    ' A Graphics can't draw onto an indexed bitmap (palette or grayscale PNG, GIF): such an image
+    ' is swapped for a 32-bit copy, which raises this event again.
     Private Sub drawBox_BackgroundImageChanged(sender As Object, e As EventArgs) Handles drawBox.BackgroundImageChanged
-        drawing = New PaintbearDrawing(drawBox.BackgroundImage)
+        If (drawBox.BackgroundImage.PixelFormat And Imaging.PixelFormat.Indexed) <> 0 Then
+            drawBox.BackgroundImage = New Bitmap(drawBox.BackgroundImage)
+        Else
+            drawing = New PaintbearDrawing(drawBox.BackgroundImage)
+        End If
     End Sub
 
     Private Sub drawBox_MouseDown(sender As Object, e As MouseEventArgs) Handles drawBox.MouseDown

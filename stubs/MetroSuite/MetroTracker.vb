@@ -50,7 +50,7 @@ Public Class MetroTracker
         End Set
     End Property
 
-    ' The pointer's height: Minimum at the bottom row, Maximum at the top.
+    ' The pointer's height: Minimum at the bottom row, Maximum at the top, drawn over the border.
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         e.Graphics.Clear(BackColor)
         If DrawGrid Then
@@ -63,14 +63,14 @@ Public Class MetroTracker
                 Next
             End Using
         End If
-        Dim pointerY As Integer = (Height - 1) - (Value - Minimum) * (Height - 1) \ (Maximum - Minimum)
-        Using pen As New Pen(ColorScheme.LineColor1)
-            e.Graphics.DrawLine(pen, 0, pointerY, Width, pointerY)
-        End Using
         If DrawBorders Then
             Using pen As New Pen(ColorScheme.BorderColor)
                 e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1)
             End Using
         End If
+        Dim pointerY As Integer = (Height - 1) - (Value - Minimum) * (Height - 1) \ (Maximum - Minimum)
+        Using pen As New Pen(ColorScheme.LineColor1)
+            e.Graphics.DrawLine(pen, 0, pointerY, Width, pointerY)
+        End Using
     End Sub
 End Class

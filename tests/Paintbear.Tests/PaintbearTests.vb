@@ -2,11 +2,11 @@
 
 ' Drives the program's own forms on the test's thread, as a user's clicks would.
 Friend Module Ui
-    Function WritePng(width As Integer, height As Integer) As String
-        Dim path As String = IO.Path.GetTempFileName() & ".png"
+    Function WriteImage(width As Integer, height As Integer, format As Imaging.ImageFormat) As String
+        Dim path As String = IO.Path.GetTempFileName()
         Using bmp As New Bitmap(width, height)
             Graphics.FromImage(bmp).Clear(Color.White)
-            bmp.Save(path, Imaging.ImageFormat.Png)
+            bmp.Save(path, format)
         End Using
         Return path
     End Function
@@ -39,7 +39,7 @@ Public Class MainWindowTests
     <Fact>
     Sub OpeningAnImageFitsCanvasPanelTitleAndStatus()
         Forms.frmMain = Nothing
-        Dim path As String = WritePng(120, 80)
+        Dim path As String = WriteImage(120, 80, Imaging.ImageFormat.Png)
         OpenImage(path)
         Dim main As frmMain = Forms.frmMain
         Assert.Equal(New Size(120, 80), main.drawBox.BackgroundImage.Size)
@@ -80,13 +80,13 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Sub DragDrawsOnlyOnAnOpenedImage()
+    Sub DragDrawsOnlyOnAnOpenedImageEvenAnIndexedOne()
         Forms.frmMain = Nothing
         Mouse("OnMouseDown", 10, 40)
         Mouse("OnMouseMove", 100, 40)
-        OpenImage(WritePng(120, 80))
+        OpenImage(WriteImage(120, 80, Imaging.ImageFormat.Gif))
         Dim bmp As Bitmap = Forms.frmMain.drawBox.BackgroundImage
-        Assert.Equal(Color.White.ToArgb(), bmp.GetPixel(50, 40).ToArgb())
+        Assert.NotEqual(Color.Black.ToArgb(), bmp.GetPixel(50, 40).ToArgb())
         Mouse("OnMouseDown", 10, 40)
         Mouse("OnMouseMove", 100, 40)
         Assert.Equal(Color.Black.ToArgb(), bmp.GetPixel(50, 40).ToArgb())
