@@ -12,13 +12,12 @@ Friend Module Ui
     End Function
 
     ' Adds an item for the path to File and clicks it, as frmMain's Open... does.
-    Function OpenImage(path As String) As PaintbearMenuItem
+    Sub OpenImage(path As String)
         Dim item As New PaintbearMenuItem()
         item.Text = path
         Forms.frmMain.MenuItem1.MenuItems.Add(item)
         item.PerformClick()
-        Return item
-    End Function
+    End Sub
 
     Sub Mouse(handler As String, x As Integer, y As Integer)
         GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
@@ -38,7 +37,6 @@ Public Class MainWindowTests
 
     <Fact>
     Sub OpeningAnImageFitsCanvasPanelTitleAndStatus()
-        Forms.frmMain = Nothing
         Dim path As String = WriteImage(120, 80, Imaging.ImageFormat.Png)
         OpenImage(path)
         Dim main As frmMain = Forms.frmMain
