@@ -2,18 +2,22 @@ Public Class frmMain
     Private drawing As PaintbearDrawing
     Private lastPoint As Point
 
-    ' Open... adds an item for the chosen file where MenuItem15 stands and clicks it, so that
-    ' PaintbearMenuItem opens the image.
     Private Sub MenuItem2_Click(sender As Object, e As EventArgs) Handles MenuItem2.Click
         Using dialog As New OpenFileDialog()
             dialog.Filter = "Images|*.bmp;*.png;*.jpg;*.jpeg;*.gif"
             If dialog.ShowDialog() = DialogResult.OK Then
-                Dim item As New PaintbearMenuItem()
-                item.Text = dialog.FileName
-                MenuItem1.MenuItems.Add(item)
-                item.PerformClick()
+                OpenImage(dialog.FileName)
             End If
         End Using
+    End Sub
+
+    ' Adds an item for the file where MenuItem15 stands and clicks it, so that PaintbearMenuItem
+    ' opens the image.
+    Friend Sub OpenImage(path As String)
+        Dim item As New PaintbearMenuItem()
+        item.Text = path
+        MenuItem1.MenuItems.Add(item)
+        item.PerformClick()
     End Sub
 
     Private Sub MenuItem3_Click(sender As Object, e As EventArgs) Handles MenuItem3.Click

@@ -11,14 +11,6 @@ Friend Module Ui
         Return path
     End Function
 
-    ' Adds an item for the path to File and clicks it, as frmMain's Open... does.
-    Sub OpenImage(path As String)
-        Dim item As New PaintbearMenuItem()
-        item.Text = path
-        Forms.frmMain.MenuItem1.MenuItems.Add(item)
-        item.PerformClick()
-    End Sub
-
     Sub Mouse(handler As String, x As Integer, y As Integer)
         GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
             Forms.frmMain.drawBox, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
@@ -38,7 +30,7 @@ Public Class MainWindowTests
     <Fact>
     Sub OpeningAnImageFitsCanvasPanelTitleAndStatus()
         Dim path As String = WriteImage(120, 80, Imaging.ImageFormat.Png)
-        OpenImage(path)
+        Forms.frmMain.OpenImage(path)
         Dim main As frmMain = Forms.frmMain
         Assert.Equal(New Size(120, 80), main.drawBox.BackgroundImage.Size)
         Assert.Equal(New Size(120, 80), main.drawBox.Size)
@@ -60,7 +52,7 @@ Public Class MainWindowTests
                                    shown.Close()
                                End Sub
         timer.Start()
-        OpenImage("/no/such/image.png")
+        Forms.frmMain.OpenImage("/no/such/image.png")
         Assert.NotNull(shown)
         Assert.NotSame(Forms.frmMain, shown)
         Assert.Equal("Paintbear 0.9(bt09t)", Forms.frmMain.Text)
@@ -82,7 +74,7 @@ Public Class DrawingTests
         Forms.frmMain = Nothing
         Mouse("OnMouseDown", 10, 40)
         Mouse("OnMouseMove", 100, 40)
-        OpenImage(WriteImage(120, 80, Imaging.ImageFormat.Gif))
+        Forms.frmMain.OpenImage(WriteImage(120, 80, Imaging.ImageFormat.Gif))
         Dim bmp As Bitmap = Forms.frmMain.drawBox.BackgroundImage
         Assert.NotEqual(Color.Black.ToArgb(), bmp.GetPixel(50, 40).ToArgb())
         Mouse("OnMouseDown", 10, 40)
