@@ -5,9 +5,14 @@ Public Class PaintbearMenuItem
             ' The item's caption is the image path. The canvas takes the bitmap's pixel size, and
             ' the panel follows the canvas.
             Dim bmp As Bitmap = New Bitmap(Me.Text)
+            Dim previous As Image = frmMain.drawBox.BackgroundImage
             frmMain.drawBox.BackgroundImage = bmp
             frmMain.drawBox.Height = bmp.Height
             frmMain.drawBox.Width = bmp.Width
+            ' The image it replaces, and an indexed bitmap that frmMain swapped for a copy, let go
+            ' of their memory and file.
+            If previous IsNot Nothing Then previous.Dispose()
+            If bmp IsNot frmMain.drawBox.BackgroundImage Then bmp.Dispose()
 
             frmMain.mainPanel.Width = frmMain.drawBox.Width
             frmMain.mainPanel.Height = frmMain.drawBox.Height

@@ -30,6 +30,7 @@ Public Class frmMain
         If (drawBox.BackgroundImage.PixelFormat And Imaging.PixelFormat.Indexed) <> 0 Then
             drawBox.BackgroundImage = New Bitmap(drawBox.BackgroundImage)
         Else
+            If drawing IsNot Nothing Then drawing.Graphics.Dispose()
             drawing = New PaintbearDrawing(drawBox.BackgroundImage)
         End If
     End Sub

@@ -32,6 +32,9 @@ Public Class MainWindowTests
         Dim path As String = WriteImage(120, 80, Imaging.ImageFormat.Png)
         Forms.frmMain.OpenImage(path)
         Dim main As frmMain = Forms.frmMain
+        Dim previous As Image = main.drawBox.BackgroundImage
+        main.OpenImage(path)
+        Assert.Throws(Of ArgumentException)(Function() previous.Width)
         Assert.Equal(New Size(120, 80), main.drawBox.BackgroundImage.Size)
         Assert.Equal(New Size(120, 80), main.drawBox.Size)
         Assert.Equal(New Size(120, 80), main.mainPanel.Size)
